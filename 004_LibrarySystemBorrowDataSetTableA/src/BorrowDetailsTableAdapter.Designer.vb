@@ -175,7 +175,7 @@ Public Class BorrowDetailsTableAdapter
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitConnection()
         Me._connection = New Global.System.Data.SqlClient.SqlConnection
-        Me._connection.ConnectionString = My.MySettings.Default.LibSysConnectionString
+        Me._connection.ConnectionString = Global.My.MySettings.Default.LibSysConnectionString
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
