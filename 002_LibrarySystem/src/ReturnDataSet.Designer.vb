@@ -678,6 +678,20 @@ Public Class ReturnDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Returned() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableReturnDetails.ReturnedColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Returned' in table 'ReturnDetails' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReturnDetails.ReturnedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ReturnRow() As ReturnRow
             Get
                 Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_ReturnDetails_Return")),ReturnRow)
@@ -705,6 +719,16 @@ Public Class ReturnDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetBookIDNull()
             Me(Me.tableReturnDetails.BookIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsReturnedNull() As Boolean
+            Return Me.IsNull(Me.tableReturnDetails.ReturnedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetReturnedNull()
+            Me(Me.tableReturnDetails.ReturnedColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -789,6 +813,8 @@ Public Class ReturnDataSet
         
         Private columnBookID As Global.System.Data.DataColumn
         
+        Private columnReturned As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -839,6 +865,13 @@ Public Class ReturnDataSet
         Public ReadOnly Property BookIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBookID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ReturnedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReturned
             End Get
         End Property
         
@@ -904,6 +937,7 @@ Public Class ReturnDataSet
             Me.columnReturnDetailID = MyBase.Columns("ReturnDetailID")
             Me.columnReturnID = MyBase.Columns("ReturnID")
             Me.columnBookID = MyBase.Columns("BookID")
+            Me.columnReturned = MyBase.Columns("Returned")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -914,6 +948,8 @@ Public Class ReturnDataSet
             MyBase.Columns.Add(Me.columnReturnID)
             Me.columnBookID = New Global.System.Data.DataColumn("BookID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBookID)
+            Me.columnReturned = New Global.System.Data.DataColumn("Returned", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturned)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnReturnDetailID}, true))
             Me.columnReturnDetailID.AutoIncrement = true
             Me.columnReturnDetailID.AutoIncrementSeed = -1

@@ -551,6 +551,8 @@ Public Class BorrowDataSet
         
         Private columnBookID As Global.System.Data.DataColumn
         
+        Private columnReturned As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -601,6 +603,13 @@ Public Class BorrowDataSet
         Public ReadOnly Property BookIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBookID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ReturnedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReturned
             End Get
         End Property
         
@@ -666,6 +675,7 @@ Public Class BorrowDataSet
             Me.columnBorrowDetailID = MyBase.Columns("BorrowDetailID")
             Me.columnBorrowID = MyBase.Columns("BorrowID")
             Me.columnBookID = MyBase.Columns("BookID")
+            Me.columnReturned = MyBase.Columns("Returned")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -676,6 +686,8 @@ Public Class BorrowDataSet
             MyBase.Columns.Add(Me.columnBorrowID)
             Me.columnBookID = New Global.System.Data.DataColumn("BookID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBookID)
+            Me.columnReturned = New Global.System.Data.DataColumn("Returned", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturned)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnBorrowDetailID}, true))
             Me.columnBorrowDetailID.AutoIncrement = true
             Me.columnBorrowDetailID.AutoIncrementSeed = -1
@@ -940,6 +952,20 @@ Public Class BorrowDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Returned() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableBorrowDetails.ReturnedColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Returned' in table 'BorrowDetails' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBorrowDetails.ReturnedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property BorrowRow() As BorrowRow
             Get
                 Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_BorrowDetails_Borrow")),BorrowRow)
@@ -967,6 +993,16 @@ Public Class BorrowDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetBookIDNull()
             Me(Me.tableBorrowDetails.BookIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsReturnedNull() As Boolean
+            Return Me.IsNull(Me.tableBorrowDetails.ReturnedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetReturnedNull()
+            Me(Me.tableBorrowDetails.ReturnedColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
